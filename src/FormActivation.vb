@@ -4,7 +4,7 @@ Imports Microsoft.Win32
 Imports System.Drawing.Drawing2D
 
 Public Class FormActivation
-    Dim oledbconn As New OleDb.OleDbConnection
+    Dim oledbconn As OleDb.OleDbConnection
 
     Sub New()
         Dim args() As String = System.Environment.GetCommandLineArgs()

@@ -296,6 +296,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub btnHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHome.Click
+        PnlHome.BringToFront()
         ViewMovie()
     End Sub
 

@@ -29,7 +29,7 @@ Partial Public Class FormMain
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "PercepMap+ V3")
         End Try
     End Sub
-    Private Sub btnCapture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCapture.Click
+    Private Sub btnCapture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCapture.Click, ToolStripMenuItem1.Click
         Try
 
             ' The clipboard is cleared first. ToApplication stores the captured image in
@@ -160,7 +160,7 @@ Partial Public Class FormMain
 
     Private Sub DataGridView2_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellEndEdit
 
-        rowNo = DataGridView1.CurrentCell.RowIndex
+        rowNo = DataGridView2.CurrentCell.RowIndex
         colNo = DataGridView2.CurrentCell.ColumnIndex
 
         ' After an edit, an answer cell in column 2 or 3 is painted black again while answers are
@@ -566,7 +566,7 @@ Partial Public Class FormMain
             bRetVal = False
         Finally
             If Not Object.Equals(hBitmap, IntPtr.Zero) Then
-                DeleteObject(hBitmap)
+                ScreenSnaperHelper.DeleteObject(hBitmap)
             End If
         End Try
         Return bRetVal

@@ -212,8 +212,6 @@ Partial Public Class FormMain
         Me.SplitContainer1.Panel2.SuspendLayout()
         Me.SplitContainer1.SuspendLayout()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataTable1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView4, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.AlphaGradientPanel1.SuspendLayout()
         Me.PnlInput.SuspendLayout()
@@ -254,8 +252,6 @@ Partial Public Class FormMain
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox4.SuspendLayout()
         CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataSet2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataTable2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.AlphaGradientPanel15.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -272,6 +268,38 @@ Partial Public Class FormMain
         'SplitContainer1.Panel2
         '
         Me.SplitContainer1.Panel2.Controls.Add(Me.DataGridView4)
+        '
+        'DataSet1
+        '
+        Me.DataSet1.DataSetName = "NewDataSet"
+        Me.DataSet1.Locale = New System.Globalization.CultureInfo("da")
+        Me.DataSet1.Tables.AddRange(New System.Data.DataTable() {Me.DataTable1})
+        '
+        'DataTable1
+        '
+        Me.DataTable1.Columns.AddRange(New System.Data.DataColumn() {Me.DataColumn1, Me.DataColumn2, Me.DataColumn3, Me.DataColumn4, Me.DataColumn5})
+        Me.DataTable1.TableName = "Table1"
+        '
+        'DataColumn1
+        '
+        Me.DataColumn1.ColumnName = "ID"
+        Me.DataColumn1.DataType = GetType(Integer)
+        '
+        'DataColumn2
+        '
+        Me.DataColumn2.ColumnName = "Percep"
+        '
+        'DataColumn3
+        '
+        Me.DataColumn3.ColumnName = "Option1"
+        '
+        'DataColumn4
+        '
+        Me.DataColumn4.ColumnName = "Option2"
+        '
+        'DataColumn5
+        '
+        Me.DataColumn5.ColumnName = "Conflict"
         '
         'DataGridView2
         '
@@ -349,38 +377,6 @@ Partial Public Class FormMain
         Me.ConflictDataGridViewCheckBoxColumn.DataPropertyName = "Conflict"
         resources.ApplyResources(Me.ConflictDataGridViewCheckBoxColumn, "ConflictDataGridViewCheckBoxColumn")
         Me.ConflictDataGridViewCheckBoxColumn.Name = "ConflictDataGridViewCheckBoxColumn"
-        '
-        'DataSet1
-        '
-        Me.DataSet1.DataSetName = "NewDataSet"
-        Me.DataSet1.Locale = New System.Globalization.CultureInfo("da")
-        Me.DataSet1.Tables.AddRange(New System.Data.DataTable() {Me.DataTable1})
-        '
-        'DataTable1
-        '
-        Me.DataTable1.Columns.AddRange(New System.Data.DataColumn() {Me.DataColumn1, Me.DataColumn2, Me.DataColumn3, Me.DataColumn4, Me.DataColumn5})
-        Me.DataTable1.TableName = "Table1"
-        '
-        'DataColumn1
-        '
-        Me.DataColumn1.ColumnName = "ID"
-        Me.DataColumn1.DataType = GetType(Integer)
-        '
-        'DataColumn2
-        '
-        Me.DataColumn2.ColumnName = "Percep"
-        '
-        'DataColumn3
-        '
-        Me.DataColumn3.ColumnName = "Option1"
-        '
-        'DataColumn4
-        '
-        Me.DataColumn4.ColumnName = "Option2"
-        '
-        'DataColumn5
-        '
-        Me.DataColumn5.ColumnName = "Conflict"
         '
         'DataGridView4
         '
@@ -1991,6 +1987,25 @@ Partial Public Class FormMain
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.TabStop = False
         '
+        'DataSet2
+        '
+        Me.DataSet2.DataSetName = "NewDataSet"
+        Me.DataSet2.Tables.AddRange(New System.Data.DataTable() {Me.DataTable2})
+        '
+        'DataTable2
+        '
+        Me.DataTable2.Columns.AddRange(New System.Data.DataColumn() {Me.DataColumn6, Me.DataColumn7})
+        Me.DataTable2.TableName = "Table1"
+        '
+        'DataColumn6
+        '
+        Me.DataColumn6.ColumnName = "Score"
+        Me.DataColumn6.DataType = GetType(Integer)
+        '
+        'DataColumn7
+        '
+        Me.DataColumn7.ColumnName = "Perception"
+        '
         'DataGridView3
         '
         Me.DataGridView3.AllowUserToAddRows = False
@@ -2052,25 +2067,6 @@ Partial Public Class FormMain
         resources.ApplyResources(Me.PerceptionDataGridViewTextBoxColumn, "PerceptionDataGridViewTextBoxColumn")
         Me.PerceptionDataGridViewTextBoxColumn.Name = "PerceptionDataGridViewTextBoxColumn"
         Me.PerceptionDataGridViewTextBoxColumn.ReadOnly = True
-        '
-        'DataSet2
-        '
-        Me.DataSet2.DataSetName = "NewDataSet"
-        Me.DataSet2.Tables.AddRange(New System.Data.DataTable() {Me.DataTable2})
-        '
-        'DataTable2
-        '
-        Me.DataTable2.Columns.AddRange(New System.Data.DataColumn() {Me.DataColumn6, Me.DataColumn7})
-        Me.DataTable2.TableName = "Table1"
-        '
-        'DataColumn6
-        '
-        Me.DataColumn6.ColumnName = "Score"
-        Me.DataColumn6.DataType = GetType(Integer)
-        '
-        'DataColumn7
-        '
-        Me.DataColumn7.ColumnName = "Perception"
         '
         'AlphaGradientPanel15
         '

@@ -9,7 +9,7 @@ Public Class FormViewer
     Private Sub FormViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A zero handle means there is nothing to show, so the picture box is left as it is.
-            If Not hImage.ToInt32 = 0 Then
+            If Not hImage = IntPtr.Zero Then
                 ' The previous image is disposed before it is replaced, so its GDI+ resources are
                 ' released.
                 If Not PictureBox1.Image Is Nothing Then

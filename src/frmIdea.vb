@@ -1,0 +1,27 @@
+''' <summary>
+''' The Idea Manager: the user collects ideas in a list and sends the selected ones to the main
+''' screen as perceptions.
+''' </summary>
+Public Class frmIdea
+
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        If txtIdea.Text.Trim <> "" Then
+            lstIdeas.Items.Add(txtIdea.Text.Trim)
+            txtIdea.Clear()
+        End If
+        txtIdea.Focus()
+    End Sub
+
+    Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
+        Dim trendlist As New ArrayList
+        For Each idea As Object In lstIdeas.CheckedItems
+            trendlist.Add(idea)
+        Next
+        If trendlist.Count = 0 Then
+            MsgBox("Please select the ideas to send to the perception map.", MsgBoxStyle.Information, "PercepMap+ V3")
+            Exit Sub
+        End If
+        FormMain.OpenSelectedTrends(trendlist)
+    End Sub
+
+End Class
