@@ -30,9 +30,11 @@ Namespace EnhancedGlassButton
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             Dim g As Graphics = e.Graphics
             g.SmoothingMode = SmoothingMode.AntiAlias
-            g.Clear(If(Parent IsNot Nothing, Parent.BackColor, BackColor))
             Dim r As New Rectangle(0, 0, Width - 1, Height - 1)
             Using path As GraphicsPath = RoundRect(r, CornerRadius)
+                Using outline As GraphicsPath = RoundRect(New Rectangle(0, 0, Width, Height), CornerRadius)
+                    Region = New Region(outline)
+                End Using
                 Using fill As New SolidBrush(If(hover, GlowColor, BackColor))
                     g.FillPath(fill, path)
                 End Using
