@@ -52,7 +52,9 @@ Module ModGlobal
     Public Function GetRegionImage(ByVal region As Rectangle) As IntPtr
         Using bmp As New Bitmap(region.Width, region.Height)
             Using g As Graphics = Graphics.FromImage(bmp)
-                g.CopyFromScreen(region.Location, Point.Empty, region.Size)
+                ' Windows copies nothing for a part off the screen; X11 refuses the whole copy.
+                Dim part As Rectangle = Rectangle.Intersect(region, Screen.PrimaryScreen.Bounds)
+                If Not part.IsEmpty Then g.CopyFromScreen(part.Location, New Point(part.X - region.X, part.Y - region.Y), part.Size)
             End Using
             Return bmp.GetHbitmap()
         End Using

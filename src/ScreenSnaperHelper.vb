@@ -27,6 +27,10 @@ Public Class ScreenSnaperHelper
     Public Shared Function GetSnapType(ByVal snapType As eSnapType) As IntPtr
         Dim area As Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
         Dim active As Form = Form.ActiveForm
+        ' frmCapture takes its snap in its Load, while Windows still has the window that opened it
+        ' (its owner) active; Mono may report frmCapture itself or no form active by then.
+        Dim capture As frmCapture = Application.OpenForms.OfType(Of frmCapture)().FirstOrDefault()
+        If capture IsNot Nothing Then active = capture.Owner
         If active IsNot Nothing Then
             If snapType = eSnapType.ActiveWindow Then
                 area = active.Bounds

@@ -15,9 +15,15 @@ Public Class frmCapture
     Private Sub frmCapture_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PictureBox1.Image = captureImage
         PictureBox1.Refresh()
+        ' Windows shows this form only after Load, so the snap sees the window that opened it;
+        ' Mono shows it before Load, so it is hidden and the window under it repainted first.
+        Me.Hide()
+        Application.DoEvents()
         ' The snap type 2 is passed as a number and cast to ScreenSnaperHelper.eSnapType inside
         ' GetSnap; the Boolean result is not used here.
         Me.GetSnap(2, eSnapMode.ToImage)
+        ' Mono ignores GetSnap's Close while another dialog (the chart window) is the active form.
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
     Public Function GetSnap(ByVal SnapType As Integer, ByVal SnapMode As eSnapMode) As Boolean
         Dim bReturn As Boolean = True

@@ -97,10 +97,11 @@ Public Module ProgramHost
                     End Function)
     End Function
 
-    ''' <summary>Waits for a file dialog, types the file name and clicks its accept button.</summary>
+    ''' <summary>Waits for a file dialog, types the file name and clicks its accept button (Cancel for Nothing).</summary>
     Public Sub AnswerFileDialog(ByVal fileName As String)
         Dim dialog As Form = WaitForForm(Function(f) f.GetType().FullName.Contains("FileDialog") OrElse AllControls(f).Any(Function(c) c.GetType().Name = "MWFFileView"))
         OnUi(Sub()
+                 If fileName Is Nothing Then ClickButton(dialog, "Cancel") : Return
                  Dim nameBox As ComboBox = AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                  nameBox.Text = fileName
                  Dim accept As Button = AllControls(dialog).OfType(Of Button)().First(Function(b) {"open", "save"}.Contains(b.Text.Replace("&", "").ToLower()))
