@@ -112,9 +112,9 @@ Public Class FormAbout
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            ' Closes whatever form is currently active rather than Me; if ActiveForm is Nothing,
-            ' the exception is reported in the message box.
-            Form.ActiveForm.Close()
+            ' Closes this form itself: under Mono, Form.ActiveForm is Nothing once a message box
+            ' has closed, even while this form is in front.
+            Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "PercepMap+ V3")
         End Try

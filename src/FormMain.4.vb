@@ -128,6 +128,9 @@ Partial Public Class FormMain
             ' Clear removes the rows of every table in DataSet1, not only Table1, and it happens
             ' before any new row is added.
             DataSet1.Clear()
+            ' Mono's grid drops rows added to its table while it shows the new-row line, so the
+            ' line is hidden until the rows are in.
+            DataGridView1.AllowUserToAddRows = False
 
             For cntr = 0 To (trendlist.Count - 1)
                 ' Table1 must exist and have ID and Percep columns. If not, the exception goes to
@@ -138,6 +141,7 @@ Partial Public Class FormMain
                 thisrow.Item("Percep") = trendlist.Item(cntr)
                 thattable.Rows.Add(thisrow)
             Next
+            DataGridView1.AllowUserToAddRows = True
 
             PnlInput.BringToFront()
             ' FileName is read as it is at this moment, so the title shows whatever file name was

@@ -86,7 +86,6 @@ Partial Class frmIdea
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Idea Manager - PercepMap+ V3"
-        Me.TopMost = True
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

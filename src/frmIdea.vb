@@ -13,15 +13,7 @@ Public Class frmIdea
     End Sub
 
     Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
-        Dim trendlist As New ArrayList
-        For Each idea As Object In lstIdeas.CheckedItems
-            trendlist.Add(idea)
-        Next
-        If trendlist.Count = 0 Then
-            MsgBox("Please select the ideas to send to the perception map.", MsgBoxStyle.Information, "PercepMap+ V3")
-            Exit Sub
-        End If
-        FormMain.OpenSelectedTrends(trendlist)
+        FormMain.OpenSelectedTrends(New ArrayList(lstIdeas.CheckedItems))
     End Sub
 
 End Class
