@@ -15,7 +15,7 @@ Public Class FormChart
                 CheckBox1.Checked = False
             End If
 
-            Dim chartfile As Object = My.Computer.FileSystem.SpecialDirectories.Temp + "PercepMapPIC.PNG"
+            Dim chartfile As Object = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, "PercepMapPIC.PNG")
             ' The browser shows a one-tag HTML page whose img source is the PNG path in the temp
             ' folder.
             Me.WebBrowser1.DocumentText = ("<img src=" & ControlChars.Quote & chartfile & ControlChars.Quote & " >")

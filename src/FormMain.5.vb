@@ -13,6 +13,8 @@ Partial Public Class FormMain
             Me.Hide()
             Dim activate As New FormActivation
             activate.ShowDialog()
+            ' Mono keeps this form disabled when the dialog ends by being hidden (its Go button), not closed.
+            Me.Enabled = True
         End If
 
 
@@ -317,7 +319,7 @@ Partial Public Class FormMain
         End If
 
         ' The same file name is used on every render, so each graph overwrites the last one.
-        fileName = My.Computer.FileSystem.SpecialDirectories.Temp & "PercepMapPIC.PNG"      'default location of generated images
+        fileName = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, "PercepMapPIC.PNG")      'default location of generated images
         ' The browser is given an HTML img tag that points at the saved file, rather than the
         ' image data itself.
         If grBuild.save(fileName) Then
@@ -520,7 +522,7 @@ Partial Public Class FormMain
 
         ' Writes to the same temp file as CreateGraph, so the two methods overwrite each other's
         ' output.
-        fileName = My.Computer.FileSystem.SpecialDirectories.Temp & "PercepMapPIC.PNG"      'default location of generated images
+        fileName = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, "PercepMapPIC.PNG")      'default location of generated images
         If grBuild.save(fileName) Then
             'The image has been saved, load the web browser to show it
             WebBrowser1.DocumentText = "<img src=""" & fileName & """ >"

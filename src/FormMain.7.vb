@@ -404,6 +404,8 @@ Partial Public Class FormMain
             Dim txttitleCount As Integer = 0
             Dim i As Integer = 0
             If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ' As in OpenSelectedTrends, the new-row line is hidden while the rows go in.
+                DataGridView1.AllowUserToAddRows = False
                 DataSet1.Clear()
                 FileName = OpenFileDialog1.FileName
                 r = File.OpenText(FileName)
@@ -486,6 +488,7 @@ Partial Public Class FormMain
                     ' add the row to the table 
                     DataTable.Rows.Add(DataRow)
                 Next
+                DataGridView1.AllowUserToAddRows = True
 
                 PnlInput.BringToFront()
                 Me.Text = "PercepMap+ V3 : Main Screen - " + FileName
@@ -577,6 +580,9 @@ Partial Public Class FormMain
     ''' </summary>
     Friend Sub ScreenCapture()
 
+        ' The Edit menu has closed by now; under X the window beneath it repaints only when the
+        ' pending messages run, so they run first and the shot does not keep the menu.
+        Application.DoEvents()
         hImage = GetRegionImage(rc)
         Dim f2 As New FormViewer
         f2.ShowDialog()
@@ -588,6 +594,9 @@ Partial Public Class FormMain
                 ' The page handler is attached each time printing is confirmed, just before Print
                 ' starts the job.
                 AddHandler PrintGraphicControl.PrintPage, AddressOf GraphicPrint
+                ' Mono sizes the printed page from the default page settings when the job starts,
+                ' before QueryPageSettings runs, so the orientation is set there too.
+                PrintGraphicControl.DefaultPageSettings.Landscape = True
                 PrintGraphicControl.Print()
             End If
         Catch ex As Exception
@@ -597,8 +606,11 @@ Partial Public Class FormMain
     Private Sub GraphicPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) ' printing
         ' Prints PercepMapPIC.PNG from the temp folder, stretched to the page's visible area. The
         ' file must already exist, or FromFile throws and the Catch in the caller reports it.
-        ' Setting HasMorePages to False keeps the job to a single page.
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(My.Computer.FileSystem.SpecialDirectories.Temp + "PercepMapPIC.PNG"), e.Graphics.VisibleClipBounds)
+        ' Setting HasMorePages to False keeps the job to a single page. Mono's printer graphics
+        ' have no visible area, so there the page inside its margins is used.
+        Dim area As RectangleF = e.Graphics.VisibleClipBounds
+        If area.IsEmpty Then area = e.MarginBounds
+        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, "PercepMapPIC.PNG")), area)
         e.HasMorePages = False
 
     End Sub
@@ -671,6 +683,7 @@ Partial Public Class FormMain
         Try
             If MsgBoxResult.Yes = MsgBox("Do you want to print the perception map?", vbYesNo + 32, "PercepMap+ V3") Then
                 AddHandler PrintGraphicControl.PrintPage, AddressOf GraphicPrint
+                PrintGraphicControl.DefaultPageSettings.Landscape = True
                 PrintGraphicControl.Print()
             End If
         Catch ex As Exception

@@ -195,6 +195,12 @@ Partial Public Class FormMain
     Private Sub DataGridView1_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
         Dim currentrow As Integer
         Try
+            ' Mono's grid loses what is typed into the new-row line, so there the row the user enters is
+            ' added to the table with its number, and the line is hidden until the edit ends (CellEndEdit).
+            If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso DataGridView1.ContainsFocus AndAlso DataGridView1.Rows(e.RowIndex).IsNewRow Then
+                DataSet1.Tables(0).Rows.Add(e.RowIndex + 1)
+                DataGridView1.AllowUserToAddRows = False
+            End If
             If firstrow = True Then
                 If DataGridView1.CurrentCell.RowIndex = DataGridView1.RowCount - 1 Then
                     currentrow = DataGridView1.CurrentCell.RowIndex
@@ -231,6 +237,21 @@ Partial Public Class FormMain
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "PercepMap+ V3")
         End Try
+    End Sub
+
+    Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
+        ' Shows the new-row line again that DataGridView1_CellEnter hid under Mono.
+        DataGridView1.AllowUserToAddRows = True
+    End Sub
+
+    Private Sub DataGridView1_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved
+        ' Mono's Delete key raises no UserDeletedRow, so there the rows below are renumbered here
+        ' (not while the whole table is cleared).
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso DataSet1.Tables(0).Rows.Count > 0 Then
+            For i As Integer = e.RowIndex To DataGridView1.RowCount - 1
+                If Not DataGridView1.Rows(i).IsNewRow Then DataGridView1.Rows(i).Cells(0).Value = i + 1
+            Next
+        End If
     End Sub
 
 

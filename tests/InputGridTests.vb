@@ -1,0 +1,46 @@
+Imports System.Reflection
+Imports PercepMapPlus
+
+''' <summary>
+''' The Input grid: perceptions typed into the new row are numbered, and deleting a row renumbers.
+''' </summary>
+<TestFixture>
+Public Class InputGridTests
+
+    <Test>
+    Public Sub TypedPerceptionsAreNumberedAndDeletingRenumbers()
+        Dim main As FormMain = ProgramHost.Main
+        Dim grid As DataGridView = main.DataGridView1
+        Try
+            ' Begin/Finish so that a message box stopping the typing fails the test instead of hanging.
+            Finish(Begin(Sub()
+                     main.btnNew.PerformClick()
+                     grid.Focus()
+                     ' As a user does: enter the new row's description cell, type, Enter.
+                     For Each text As String In {"Good taste", "Low price", "Fresh"}
+                         grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(1)
+                         grid.BeginEdit(True)
+                         grid.EditingControl.Text = text
+                         grid.EndEdit()
+                     Next
+                 End Sub))
+            Dim rows As Func(Of String()) = Function() main.DataSet1.Tables("Table1").Rows.Cast(Of DataRow)().Select(Function(r) r("ID").ToString() & " " & r("Percep").ToString()).ToArray()
+            Assert.That(OnUi(rows), [Is].EqualTo({"1 Good taste", "2 Low price", "3 Fresh"}))
+
+            ' Select the first row by its header and press Delete.
+            OnUi(Sub()
+                     grid.ClearSelection()
+                     grid.CurrentCell = grid.Rows(0).Cells(0)
+                     grid.Rows(0).Selected = True
+                     GetType(DataGridView).GetMethod("ProcessDeleteKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {Keys.Delete})
+                 End Sub)
+            Assert.That(OnUi(rows), [Is].EqualTo({"1 Low price", "2 Fresh"}))
+        Finally
+            OnUi(Sub()
+                     main.btnNew.Focus()
+                     main.btnNew.PerformClick()
+                 End Sub)
+        End Try
+    End Sub
+
+End Class
