@@ -300,6 +300,7 @@ Partial Public Class FormMain
         'DataColumn5
         '
         Me.DataColumn5.ColumnName = "Conflict"
+        Me.DataColumn5.DataType = GetType(Boolean)
         '
         'DataGridView2
         '
