@@ -45,7 +45,8 @@ Namespace WinGraphviz
             info.RedirectStandardOutput = True
             info.RedirectStandardError = True
             Using p As Process = Process.Start(info)
-                Dim errors = p.StandardError.ReadToEndAsync()
+                ' Read in the background so that dot never blocks on a full error stream.
+                p.StandardError.ReadToEndAsync()
                 Using input As New StreamWriter(p.StandardInput.BaseStream, New Text.UTF8Encoding(False))
                     input.Write(dotText)
                 End Using
