@@ -109,6 +109,15 @@ Public Module ProgramHost
              End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Waits until a user could click the button: Mono ignores a click while it keeps the form
+    ''' disabled around another dialog, and will not close a form while another modal form is
+    ''' still the active one, as it is until the window manager focuses the new dialog.
+    ''' </summary>
+    Public Sub WaitUntilClickable(ByVal button As Button)
+        WaitUntil(Function() OnUi(Function() button.CanSelect AndAlso (Form.ActiveForm Is Nothing OrElse Form.ActiveForm Is button.FindForm() OrElse Not Form.ActiveForm.Modal)))
+    End Sub
+
     Public Sub ClickButton(ByVal owner As Control, ByVal text As String)
         AllControls(owner).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "").Trim() = text).PerformClick()
     End Sub

@@ -80,12 +80,11 @@ Public Class SmallFormsTests
         Dim eula As FormEULA = WaitForForm(Of FormEULA)()
         Assert.That(OnUi(Function() eula.txtLicence.ReadOnly), [Is].True)
         Assert.That(OnUi(Function() eula.txtLicence.Text), Does.StartWith("END USER LICENCE AGREEMENT"))
-        WaitUntil(Function() OnUi(Function() eula.btnOK.CanSelect))
+        WaitUntilClickable(eula.btnOK)
         OnUi(Sub() eula.btnOK.PerformClick())
         Finish(licence)
         Assert.That(OnUi(Function() eula.Visible), [Is].False)
-        ' PerformClick does nothing while Mono keeps the form disabled around another dialog.
-        WaitUntil(Function() OnUi(Function() about.Button1.CanSelect))
+        WaitUntilClickable(about.Button1)
         Begin(Sub() about.Button1.PerformClick())
         Finish(shown)
         Assert.That(OnUi(Function() about.Visible), [Is].False)
@@ -104,8 +103,7 @@ Public Class SmallFormsTests
             Assert.That(AnswerMessageBox("OK"), [Is].Not.Empty)
             Finish(sysInfo)
         Finally
-            ' PerformClick does nothing while Mono keeps the form disabled around another dialog.
-            WaitUntil(Function() OnUi(Function() about.Button1.CanSelect))
+            WaitUntilClickable(about.Button1)
             Begin(Sub() about.Button1.PerformClick())
             Finish(shown)
         End Try
