@@ -480,6 +480,8 @@ Partial Public Class FormMain
                 DataGridView2.Rows(i).Cells(3).Style.BackColor = Color.Black
             Next
         End If
+        ' Mono does not repaint the grid when a cell's style changes, so it is repainted here.
+        DataGridView2.Invalidate()
 
     End Sub
 

@@ -1,25 +1,8 @@
 ' Stand-in for the WinGraphviz COM component, which cannot be had here: the DOT object that
 ' CreateObject("Wingraphviz.dot") makes. It hands the DOT text on to Graphviz's dot program.
-' Mono cannot activate a class by its ProgId (Type.GetTypeFromProgID is not supported), so the
-' module below, in the global namespace, is the CreateObject that the program's calls find first.
 Imports System.Diagnostics
 Imports System.IO
 Imports System.Runtime.InteropServices
-
-Public Module ComActivation
-
-    ''' <summary>A class of this library whose ProgId matches (case-insensitive, as on Windows), else Visual Basic's CreateObject.</summary>
-    Public Function CreateObject(ByVal ProgId As String, Optional ByVal ServerName As String = "") As Object
-        For Each t As Type In GetType(ComActivation).Assembly.GetTypes()
-            Dim found As Object() = t.GetCustomAttributes(GetType(ProgIdAttribute), False)
-            If found.Length = 1 AndAlso String.Equals(CType(found(0), ProgIdAttribute).Value, ProgId, StringComparison.OrdinalIgnoreCase) Then
-                Return Activator.CreateInstance(t)
-            End If
-        Next
-        Return Microsoft.VisualBasic.Interaction.CreateObject(ProgId, ServerName)
-    End Function
-
-End Module
 
 Namespace WinGraphviz
 
