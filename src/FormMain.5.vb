@@ -106,7 +106,7 @@ Partial Public Class FormMain
         Dim perception1 As String = ""          'label line of each node
 
         ' Shape names are lowercased to match DOT's lowercase shape keywords. Font and size are
-        ' placed into the node defaults exactly as typed.
+        ' placed into the node defaults as typed, the font in quotes, as a name may hold spaces.
         shape = cmbShape.Text.ToLower
         fontname = cmbFont.Text
         fontsize = cmbSize.Text
@@ -284,7 +284,7 @@ Partial Public Class FormMain
 
         '''''' Setup the graph...
 
-        gr = "digraph G {" & "node [shape = " & shape & ", fontname =" & fontname & ", fontsize = " & fontsize & ", style = filled]; " _
+        gr = "digraph G {" & "node [shape = " & shape & ", fontname =""" & fontname & """, fontsize = " & fontsize & ", style = filled]; " _
             & strNodes & "" & strNodes1 & "" & strLoopNodes & "" & strConflict & "" & strConflictNodes & "}"
 
 
@@ -315,7 +315,7 @@ Partial Public Class FormMain
         grBuild = obj.ToPNG(gr)
         If grBuild Is Nothing Then
             MsgBox("Unable to generate to PNG")
-
+            Exit Sub
         End If
 
         ' The same file name is used on every render, so each graph overwrites the last one.
@@ -488,7 +488,7 @@ Partial Public Class FormMain
 
         '''''' Setup the graph...
 
-        gr = "digraph G {" & "node [shape = " & shape & ", fontname =" & fontname & ", fontsize = " & fontsize & ", style = filled]; " _
+        gr = "digraph G {" & "node [shape = " & shape & ", fontname =""" & fontname & """, fontsize = " & fontsize & ", style = filled]; " _
             & strNodes & "" & strNodes1 & "" & strLoopNodes & "" & strConflict & "" & strConflictNodes & "}"
 
 
@@ -517,7 +517,7 @@ Partial Public Class FormMain
         grBuild = obj.ToPNG(gr)
         If grBuild Is Nothing Then
             MsgBox("Unable to generate to PNG")
-
+            Exit Sub
         End If
 
         ' Writes to the same temp file as CreateGraph, so the two methods overwrite each other's

@@ -52,6 +52,26 @@ Partial Public Class MapTests
     End Sub
 
     <Test>
+    Public Sub FontNamesOfSeveralWordsAreDrawnAndAGraphDotCannotReadGivesItsMessages()
+        Try
+            OnUi(Sub() main.cmbFont.Text = "Times New Roman")
+            Assert.That(Run(Sub() main.btnMap.PerformClick()), [Is].Empty)
+            Assert.That(File.Exists(MapFile))
+            OnUi(Sub() main.cmbShape.Text = "Double Circle")
+            File.Delete(MapFile)
+            Assert.That(Run(Sub() main.btnMap.PerformClick()), [Is].EqualTo({"DOT Format Error", "Unable to generate to PNG"}))
+            Assert.That(Run(Sub() main.CheckBox1.Checked = True).Distinct(), [Is].EqualTo({"DOT Format Error", "Unable to generate to PNG"}))
+            Assert.That(File.Exists(MapFile), [Is].False)
+        Finally
+            OnUi(Sub()
+                     main.cmbFont.Text = "Arial"
+                     main.cmbShape.Text = "Ellipse"
+                     main.CheckBox1.Checked = False
+                 End Sub)
+        End Try
+    End Sub
+
+    <Test>
     Public Sub LongDescriptionsAreWrappedOnTheMap()
         Fill({New String() {"1", "Prices", "2", "", ""}, New String() {"2", "Wages", "1", "", ""}})
         Assert.That(Run(Sub() main.btnMap.PerformClick()), [Is].Empty)
