@@ -27,6 +27,8 @@ Partial Public Class FormMain
             ' Num counts rows from zero, so the first row of the table is reported as row 0 in the
             ' messages below.
             Num = 0
+            ' The lead column is read once, as the selection may switch back to option1 below.
+            Dim notSure As Boolean = RadioButton2.Checked
             If DataSet1.Tables(0).Rows.Count > 0 Then
                 ' This pass does not stop at the first empty cell, so one message appears for each
                 ' empty required cell, and the panel holding the missing data is brought forward
@@ -46,19 +48,20 @@ Partial Public Class FormMain
                         Else
                             ' Only the lead column selected by the radio buttons has to be filled;
                             ' the other lead column may stay empty.
-                            If RadioButton1.Checked Then
+                            If RadioButton1.Checked And Not notSure Then
                                 If row("option1") Is DBNull.Value Then
                                     MsgBox("Leads To? column Empty for row: " + Num, MsgBoxStyle.Exclamation, "PercepMap+ V3")
                                     PnlLead.BringToFront()
                                     chkGraph = False
                                     Call CLearlistbox()
                                 End If
-                            ElseIf RadioButton2.Checked Then
+                            ElseIf notSure Then
                                 If row("option2") Is DBNull.Value Then
                                     MsgBox("Not Sure? column Empty for row: " + Num, MsgBoxStyle.Exclamation, "PercepMap+ V3")
                                     PnlLead.BringToFront()
                                     ' After an empty option2 cell the selection switches back to
-                                    ' option1, so the next call checks option1.
+                                    ' option1, so the next call checks option1; the rows after it
+                                    ' in this pass are still checked for option2.
                                     RadioButton1.Checked = True
                                     chkGraph = False
                                     Call CLearlistbox()
