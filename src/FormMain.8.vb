@@ -197,9 +197,11 @@ Partial Public Class FormMain
         Try
             ' Mono's grid loses what is typed into the new-row line, so there the row the user enters is
             ' added to the table with its number, and the line is hidden until the edit ends (CellEndEdit).
+            ' The cell is entered again on that row, as Mono moves it to the table's current row.
             If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso DataGridView1.ContainsFocus AndAlso DataGridView1.Rows(e.RowIndex).IsNewRow Then
                 DataSet1.Tables(0).Rows.Add(e.RowIndex + 1)
                 DataGridView1.AllowUserToAddRows = False
+                DataGridView1.CurrentCell = DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex)
             End If
             If firstrow = True Then
                 If DataGridView1.CurrentCell.RowIndex = DataGridView1.RowCount - 1 Then

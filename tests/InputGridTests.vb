@@ -35,6 +35,22 @@ Public Class InputGridTests
                      GetType(DataGridView).GetMethod("ProcessDeleteKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {Keys.Delete})
                  End Sub)
             Assert.That(OnUi(rows), [Is].EqualTo({"1 Low price", "2 Fresh"}))
+
+            ' A perception typed below the rows of an opened file is added after them.
+            Dim file As String = Path.Combine(Path.GetTempPath(), "InputGridTests.pmt")
+            IO.File.WriteAllLines(file, {"Shop", "1|Good taste|2||", "2|Low price|1||", "none"})
+            Dim opening As IAsyncResult = Begin(Sub() main.btnOpen.PerformClick())
+            AnswerFileDialog(file)
+            Finish(opening)
+            Finish(Begin(Sub()
+                             grid.Focus()
+                             grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(1)
+                             grid.BeginEdit(True)
+                             grid.EditingControl.Text = "Fresh"
+                             grid.EndEdit()
+                         End Sub))
+            Assert.That(OnUi(rows), [Is].EqualTo({"1 Good taste", "2 Low price", "3 Fresh"}))
+            IO.File.Delete(file)
         Finally
             OnUi(Sub()
                      main.btnNew.Focus()
