@@ -9,7 +9,7 @@ Public Class FormActivation
     Sub New()
         Dim args() As String = System.Environment.GetCommandLineArgs()
         For Each s As String In args
-            If s.Split("=")(0).ToLower = "/u" Then
+            If s.Split("=")(0).ToLower = "/u" And s.Contains("=") Then
                 Dim msiPath As String = s.Split("=")(1)
                 Dim exePath = System.Environment.GetFolderPath(Environment.SpecialFolder.System)
                 Dim infoStartMsiexec As New ProcessStartInfo(exePath & "\msiexec.exe", "/i """ & msiPath & """")

@@ -57,6 +57,7 @@ Public Class FormChart
         FormMain.GetSnap(0, FormMain.eSnapMode.ToApplication)
         Dim formConfirm As New frmCapture
         formConfirm.ShowDialog()
+        formConfirm.Dispose()
 
     End Sub
 End Class

@@ -15,7 +15,7 @@ Partial Public Class FormMain
     ''' The command line is scanned before InitializeComponent, so in uninstall mode the form's
     ''' controls are never built. An argument such as "/U=ABC" splits into "/U" and "ABC"; the first
     ''' part lowercases to "/u" and matches, so msiexec is started with "/x ABC". Only the text
-    ''' between the first and second "=" becomes the product code.
+    ''' between the first and second "=" becomes the product code; "/u" with no "=" is no switch.
     ''' </summary>
     Public Sub New()
         Dim No As String
@@ -23,7 +23,7 @@ Partial Public Class FormMain
         ' it can match "/u".
         Dim Arr() As String = System.Environment.GetCommandLineArgs
         For Each No In Arr
-            If No.Split("="c)(0).ToLower = "/u" Then
+            If No.Split("="c)(0).ToLower = "/u" And No.Contains("=") Then
                 Dim ProductID As String = No.Split("="c)(1)
                 ' SpecialFolder.System resolves to the Windows system directory, where msiexec.exe
                 ' is expected to be found.

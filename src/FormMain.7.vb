@@ -592,7 +592,8 @@ Partial Public Class FormMain
         Try
             If MsgBoxResult.Yes = MsgBox("Do you want to print the perception map?", vbYesNo + 32, "PercepMap+ V3") Then
                 ' The page handler is attached each time printing is confirmed, just before Print
-                ' starts the job.
+                ' starts the job, once the one an earlier job attached is removed.
+                RemoveHandler PrintGraphicControl.PrintPage, AddressOf GraphicPrint
                 AddHandler PrintGraphicControl.PrintPage, AddressOf GraphicPrint
                 ' Mono sizes the printed page from the default page settings when the job starts,
                 ' before QueryPageSettings runs, so the orientation is set there too.
@@ -682,6 +683,7 @@ Partial Public Class FormMain
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         Try
             If MsgBoxResult.Yes = MsgBox("Do you want to print the perception map?", vbYesNo + 32, "PercepMap+ V3") Then
+                RemoveHandler PrintGraphicControl.PrintPage, AddressOf GraphicPrint
                 AddHandler PrintGraphicControl.PrintPage, AddressOf GraphicPrint
                 PrintGraphicControl.DefaultPageSettings.Landscape = True
                 PrintGraphicControl.Print()

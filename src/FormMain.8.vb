@@ -39,6 +39,7 @@ Partial Public Class FormMain
             GetSnap(0, eSnapMode.ToApplication)
             Dim vw As New frmCapture
             vw.ShowDialog()
+            vw.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "PercepMap+ V3")
         End Try
@@ -602,7 +603,9 @@ Partial Public Class FormMain
     Private Function SnapToClipboard(ByRef hBitmap As System.IntPtr) As Boolean
         Dim bRetVal As Boolean = True
         Try
-            Clipboard.SetDataObject(System.Drawing.Image.FromHbitmap(hBitmap), True)
+            Using snap As System.Drawing.Image = System.Drawing.Image.FromHbitmap(hBitmap)
+                Clipboard.SetDataObject(snap, True)
+            End Using
         Catch ex As Exception
             bRetVal = False
         End Try
@@ -628,7 +631,9 @@ Partial Public Class FormMain
             End With
 
             If oDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                System.Drawing.Image.FromHbitmap(hBitmap).Save(oDlg.FileName, GetImageFormat(oDlg.FileName))
+                Using snap As System.Drawing.Image = System.Drawing.Image.FromHbitmap(hBitmap)
+                    snap.Save(oDlg.FileName, GetImageFormat(oDlg.FileName))
+                End Using
             Else
                 bRetVal = False
             End If

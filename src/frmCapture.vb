@@ -63,7 +63,9 @@ Public Class frmCapture
         Dim bReturn As Boolean = True
         Try
             ' Passing True keeps the copied image on the clipboard after the application exits.
-            System.Windows.Forms.Clipboard.SetDataObject(System.Drawing.Image.FromHbitmap(hBitmap), True)
+            Using snap As System.Drawing.Image = System.Drawing.Image.FromHbitmap(hBitmap)
+                System.Windows.Forms.Clipboard.SetDataObject(snap, True)
+            End Using
         Catch ex As Exception
             bReturn = False
         End Try
@@ -92,8 +94,9 @@ Public Class frmCapture
 
             ' Cancelling the dialog counts as failure, so GetSnap returns False.
             If (SaveAs.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-                System.Drawing.Image.FromHbitmap(hBitmap). _
-                  Save(SaveAs.FileName, GetImageFormat(SaveAs.FileName))
+                Using snap As System.Drawing.Image = System.Drawing.Image.FromHbitmap(hBitmap)
+                    snap.Save(SaveAs.FileName, GetImageFormat(SaveAs.FileName))
+                End Using
             Else
                 bReturn = False
             End If
