@@ -251,6 +251,7 @@ Public Class FormActivation
         FS_Form = New FormSplash
         Form.ActiveForm.Hide()
         FS_Form.ShowDialog()
+        FS_Form.Dispose()
     End Sub
 
     Private Sub GlassButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassButton1.Click

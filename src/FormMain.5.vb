@@ -13,6 +13,7 @@ Partial Public Class FormMain
             Me.Hide()
             Dim activate As New FormActivation
             activate.ShowDialog()
+            activate.Dispose()
             ' Mono keeps this form disabled when the dialog ends by being hidden (its Go button), not closed.
             Me.Enabled = True
         End If
@@ -25,6 +26,7 @@ Partial Public Class FormMain
         Else
             Dim splash As New FormSplash
             splash.ShowDialog()
+            splash.Dispose()
 
             ' Each combo takes its first item as the default, so each needs at least one item at
             ' design time.
