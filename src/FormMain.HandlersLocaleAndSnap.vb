@@ -291,7 +291,7 @@ Partial Public Class FormMain
         selectedMenuItem.Checked = True
     End Sub
 
-    Private Sub GermanToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DanishToolStripMenuItem.Click
+    Private Sub DanishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DanishToolStripMenuItem.Click
         Try
             ' Grid headers are set in code below because ApplyLocale walks only controls and tool
             ' strip items, not grid columns.
@@ -685,7 +685,7 @@ Partial Public Class FormMain
 
 #End Region
 
-    Private Sub FormPercep_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub FormMain_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         ' When fromTrend is set, the form starts a new project once and clears the flag, so later
         ' visibility changes do not reset the project again.
         If fromTrend = True Then
