@@ -54,7 +54,7 @@ Public Class FormChart
     Private Sub btnCapture_Click(sender As System.Object, e As System.EventArgs) Handles btnCapture.Click
         ' Clears the clipboard before GetSnap runs, then waits on the modal frmCapture dialog.
         Clipboard.Clear()
-        FormMain.GetSnap(0, FormMain.eSnapMode.ToApplication)
+        FormMain.GetSnap(ScreenSnaperHelper.eSnapType.Screen, FormMain.eSnapMode.ToApplication)
         Dim formConfirm As New frmCapture
         formConfirm.ShowDialog()
         formConfirm.Dispose()

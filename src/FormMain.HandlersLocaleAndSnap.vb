@@ -32,11 +32,10 @@ Partial Public Class FormMain
     Private Sub btnCapture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCapture.Click, ToolStripMenuItem1.Click
         Try
 
-            ' The clipboard is cleared first. ToApplication stores the captured image in
-            ' captureImage before frmCapture opens modally, and SnapType 0 goes unchanged to
-            ' ScreenSnaperHelper.GetSnapType.
+            ' The clipboard is cleared first. ToApplication stores the captured screen in
+            ' captureImage before frmCapture opens modally.
             Clipboard.Clear()
-            GetSnap(0, eSnapMode.ToApplication)
+            GetSnap(ScreenSnaperHelper.eSnapType.Screen, eSnapMode.ToApplication)
             Dim vw As New frmCapture
             vw.ShowDialog()
             vw.Dispose()

@@ -590,7 +590,7 @@ Partial Public Class FormMain
     End Sub
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Try
-            If MsgBoxResult.Yes = MsgBox("Do you want to print the perception map?", vbYesNo + 32, "PercepMap+ V3") Then
+            If MsgBoxResult.Yes = MsgBox("Do you want to print the perception map?", vbYesNo + MsgBoxStyle.Question, "PercepMap+ V3") Then
                 ' The page handler is attached each time printing is confirmed, just before Print
                 ' starts the job, once the one an earlier job attached is removed.
                 RemoveHandler PrintGraphicControl.PrintPage, AddressOf GraphicPrint
@@ -624,9 +624,9 @@ Partial Public Class FormMain
 
     Private Sub CloseForm()
 
-        ' vbYesNo + 32 adds the question icon to the prompt. On Yes, End stops the program at
-        ' once, so no form closing events run.
-        If MsgBoxResult.Yes = MsgBox("Do you want to exit?", vbYesNo + 32, "PercepMap+ V3") Then
+        ' MsgBoxStyle.Question adds the question icon to the prompt. On Yes, End stops the program
+        ' at once, so no form closing events run.
+        If MsgBoxResult.Yes = MsgBox("Do you want to exit?", vbYesNo + MsgBoxStyle.Question, "PercepMap+ V3") Then
             chkexit = True
             End
         Else
@@ -682,7 +682,7 @@ Partial Public Class FormMain
 
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         Try
-            If MsgBoxResult.Yes = MsgBox("Do you want to print the perception map?", vbYesNo + 32, "PercepMap+ V3") Then
+            If MsgBoxResult.Yes = MsgBox("Do you want to print the perception map?", vbYesNo + MsgBoxStyle.Question, "PercepMap+ V3") Then
                 RemoveHandler PrintGraphicControl.PrintPage, AddressOf GraphicPrint
                 AddHandler PrintGraphicControl.PrintPage, AddressOf GraphicPrint
                 PrintGraphicControl.DefaultPageSettings.Landscape = True

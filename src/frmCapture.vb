@@ -19,9 +19,8 @@ Public Class frmCapture
         ' Mono shows it before Load, so it is hidden and the window under it repainted first.
         Me.Hide()
         Application.DoEvents()
-        ' The snap type 2 is passed as a number and cast to ScreenSnaperHelper.eSnapType inside
-        ' GetSnap; the Boolean result is not used here.
-        Me.GetSnap(2, eSnapMode.ToImage)
+        ' Takes the client area of the active window; the Boolean result is not used here.
+        Me.GetSnap(ScreenSnaperHelper.eSnapType.ActiveClient, eSnapMode.ToImage)
         ' Mono ignores GetSnap's Close while another dialog (the chart window) is the active form.
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
@@ -30,7 +29,7 @@ Public Class frmCapture
         Dim hBitmap As IntPtr = IntPtr.Zero
 
         Try
-            hBitmap = ScreenSnaperHelper.GetSnapType(CType(SnapType, ScreenSnaperHelper.eSnapType))
+            hBitmap = ScreenSnaperHelper.GetSnapType(SnapType)
             ' A zero handle means the capture produced nothing, so the call returns False without
             ' touching the clipboard or a file.
             If Not Object.Equals(hBitmap, IntPtr.Zero) Then
