@@ -39,9 +39,6 @@ Public Class FormAbout
         For Each ctl As Control In Me.Controls
             ApplyLocaleToControl(ctl, component_resource_manager, culture_info)
         Next ctl
-
-        Dim resources As _
-            New ResourceManager("Localized.FormAbout", Me.GetType().Assembly)
     End Sub
 
     ''' <summary>

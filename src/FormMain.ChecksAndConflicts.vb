@@ -200,17 +200,14 @@ Partial Public Class FormMain
             txtNodes.Text = DataSet1.Tables(0).Rows.Count.ToString
 
 
-            Dim TypeGraph As String
-
-            TypeGraph = "dot"
             CalculateNodePerception()
 
             ' IsOnlyID chooses between the two drawing calls; both receive the same "dot" graph
             ' type string.
             If IsOnlyID = False Then
-                CreateGraph(TypeGraph)
+                CreateGraph("dot")
             Else
-                CreateGraphWithoutDesc(TypeGraph)
+                CreateGraphWithoutDesc("dot")
             End If
 
             Dim tempStoreString, tempStoreScore As String

@@ -132,13 +132,11 @@ Partial Public Class FormMain
 
     Private Sub FormMain_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
-        Dim w As String
+        Dim w As Integer
         ' Column widths grow by however much the grid exceeds 593 pixels. For a grid 793 wide, w
         ' is 200, so the perception column becomes 650 and DataGridViewTextBoxColumn2 becomes 210.
         w = DataGridView1.Width - 593
         PercepDataGridViewTextBoxColumn.Width = 450 + w
-        Dim w2 As String
-        w2 = SplitContainer1.Width - 593
         DataGridViewTextBoxColumn2.Width = 10 + w
     End Sub
 
@@ -349,11 +347,6 @@ Partial Public Class FormMain
                 ctl, component_resource_manager, _
                 culture_info)
         Next ctl
-
-        ' Load the resource file with translation strings
-        Dim resource_manager As New System.Resources.ResourceManager( _
-            "Localized.FormMain", _
-             Me.GetType().Assembly)
 
     End Sub
 

@@ -103,8 +103,6 @@ Partial Public Class FormMain
 
         Dim gr As String = ""
 
-        Dim test As String = ""
-
         Dim perception1 As String = ""          'label line of each node
 
         ' Shape names are lowercased to match DOT's lowercase shape keywords. Font and size are
@@ -232,8 +230,7 @@ Partial Public Class FormMain
 
             ' Every node's colour is stated again as a separate statement, placed between the loop
             ' shapes and the conflict shapes in the final DOT text.
-            test = identifier & "[color = " & newvalue & "] ;"
-            strConflict += test
+            strConflict += identifier & "[color = " & newvalue & "] ;"
 
             ' The wrapping buffers are built with +=, so they must be cleared. Otherwise the next
             ' row's label would start with this row's text.
@@ -255,31 +252,20 @@ Partial Public Class FormMain
         ''''''''''''''''''''''''''Status of Loop Nodes
 
         'Then execute a loop for number of rows
-        Dim indexloopnodes As Integer = 0
-
-
-        Dim loopidentifier As String
-        Dim loop_NA As String = ""
         ' Each entry becomes "ID[shape =doubleoctagon] ;".
         For Each Value As String In LoopNodes
 
-            loopidentifier = Value
-            loop_NA = loopidentifier & "[shape =doubleoctagon] ;"
-            strLoopNodes += loop_NA
+            strLoopNodes += Value & "[shape =doubleoctagon] ;"
 
         Next
 
         ''''''''''''''''''''''''''''''''Status of Conflict Nodes
 
         ' For conflictnodes appearance
-        Dim conflictidentifier As String
-        Dim conflict_NA As String = ""
 
         For Each Value As String In ConflictNodes
 
-            conflictidentifier = Value
-            conflict_NA = conflictidentifier & "[shape =tripleoctagon] ;"
-            strConflictNodes += conflict_NA
+            strConflictNodes += Value & "[shape =tripleoctagon] ;"
 
 
         Next
@@ -287,15 +273,13 @@ Partial Public Class FormMain
         '''''' Setup the graph...
 
         gr = "digraph G {" & "node [shape = " & shape & ", fontname =""" & fontname & """, fontsize = " & fontsize & ", style = filled]; " _
-            & strNodes & "" & strNodes1 & "" & strLoopNodes & "" & strConflict & "" & strConflictNodes & "}"
+            & strNodes & strNodes1 & strLoopNodes & strConflict & strConflictNodes & "}"
 
 
         Dim obj
-        Dim objType As String
-        objType = "Wingraphviz." & graphtype
         ' The ProgID is built at run time, so a graphtype of "DOT" creates "Wingraphviz.DOT"
         ' through late-bound COM.
-        obj = CreateObject(objType)
+        obj = CreateObject("Wingraphviz." & graphtype)
         If obj Is Nothing Then
             MsgBox("Unable to load the object Wingraphviz.dot")
 
@@ -358,8 +342,6 @@ Partial Public Class FormMain
         Dim fontsize As String
 
         Dim gr As String = ""
-
-        Dim test As String = ""
 
         Dim perception1 As String = ""          'label line of each node
 
@@ -437,8 +419,7 @@ Partial Public Class FormMain
             strLeads = identifier & "->" & lead & ";"
             strNodes1 += strLeads
 
-            test = identifier & "[color = " & newvalue & "] ;"
-            strConflict += test
+            strConflict += identifier & "[color = " & newvalue & "] ;"
 
             testcombine = ""
             newmaxstring = ""
@@ -458,32 +439,21 @@ Partial Public Class FormMain
         ''''''''''''''''''''''''''Status of Loop Nodes
 
         'Then execute a loop for number of rows
-        Dim indexloopnodes As Integer = 0
-
-
-        Dim loopidentifier As String
-        Dim loop_NA As String = ""
         ' Loop and conflict shapes are added exactly as in CreateGraph, so the conflict shape
         ' again wins when a node is in both lists.
         For Each Value As String In LoopNodes
 
-            loopidentifier = Value
-            loop_NA = loopidentifier & "[shape =doubleoctagon] ;"
-            strLoopNodes += loop_NA
+            strLoopNodes += Value & "[shape =doubleoctagon] ;"
 
         Next
 
         ''''''''''''''''''''''''''''''''Status of Conflict Nodes
 
         ' For conflictnodes appearance
-        Dim conflictidentifier As String
-        Dim conflict_NA As String = ""
 
         For Each Value As String In ConflictNodes
 
-            conflictidentifier = Value
-            conflict_NA = conflictidentifier & "[shape =tripleoctagon] ;"
-            strConflictNodes += conflict_NA
+            strConflictNodes += Value & "[shape =tripleoctagon] ;"
 
 
         Next
@@ -491,14 +461,12 @@ Partial Public Class FormMain
         '''''' Setup the graph...
 
         gr = "digraph G {" & "node [shape = " & shape & ", fontname =""" & fontname & """, fontsize = " & fontsize & ", style = filled]; " _
-            & strNodes & "" & strNodes1 & "" & strLoopNodes & "" & strConflict & "" & strConflictNodes & "}"
+            & strNodes & strNodes1 & strLoopNodes & strConflict & strConflictNodes & "}"
 
 
         Dim obj
-        Dim objType As String
-        objType = "Wingraphviz." & graphtype
         ' Creates the WinGraphviz COM object from the graphtype argument.
-        obj = CreateObject(objType)
+        obj = CreateObject("Wingraphviz." & graphtype)
         If obj Is Nothing Then
             MsgBox("Unable to load the object Wingraphviz.dot")
 

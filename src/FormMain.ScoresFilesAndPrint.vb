@@ -13,14 +13,11 @@ Partial Public Class FormMain
 
     Private Sub CalculateNodePerception()
         Dim n As Integer
-        Dim x, y, temp_str, list_str, temp_str1 As String
+        Dim temp_str As String
         Dim result_str As String
         Dim firstmember As String
         Dim A As System.Collections.ArrayList
         Dim divider As Decimal
-        x = ""
-        y = ""
-        list_str = ""
 
 
         'Clear Value
@@ -182,8 +179,7 @@ Partial Public Class FormMain
             If CollectorArray.Count > 0 Then
                 result_str = CollectorArray(0)
                 For i = 1 To CollectorArray.Count - 1
-                    temp_str1 = CollectorArray(i)
-                    result_str = result_str & "," & temp_str1
+                    result_str = result_str & "," & CollectorArray(i)
                 Next
                 Listbox1.Items.Add(result_str)
             End If
@@ -215,7 +211,7 @@ Partial Public Class FormMain
                                     Exit Do
                                 End If
                                 A.Add(temp_str)
-                                result_str = result_str + "," + CStr(temp_str)
+                                result_str = result_str + "," + temp_str
                             End If
                         Next
                     Loop
@@ -385,8 +381,7 @@ Partial Public Class FormMain
         Dim strLine As String
         Dim r As StreamReader
         Dim A As System.Collections.ArrayList
-        Dim c1, conflict_str, str1 As String
-        c1 = ""
+        Dim conflict_str As String
 
         OpenFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath
         OpenFileDialog1.Filter = "Text files (*.pmt)|*.pmt"
@@ -394,7 +389,6 @@ Partial Public Class FormMain
         OpenFileDialog1.RestoreDirectory = True
         conflict_str = CStr(False)
         FileName = ""
-        Dim txttemp As String = ""
 
         Try
             A = New System.Collections.ArrayList
@@ -444,8 +438,7 @@ Partial Public Class FormMain
                     ' line "0|A|2||" becomes ID 1 leading to 3, which matches the old ID 2 on the
                     ' third line being renumbered to 3.
                     If chk = True Then
-                        DBCount = Convert.ToInt32(i)
-                        c = DBCount.ToString
+                        c = i.ToString
                         percep_str = strArr(1)
                         DBCount = Convert.ToInt32(strArr(2)) + 1
                         option1_selected_str = DBCount.ToString
@@ -544,7 +537,7 @@ Partial Public Class FormMain
                 'Open File for write
                 FileOpen(1, FileName, OpenMode.Output)
 
-                PrintLine(1, "" + str_u) ' Write string to file.
+                PrintLine(1, str_u) ' Write string to file.
                 If DataSet1.Tables(0).Rows.Count <> 0 Then
 
                     ' Write string to file.
@@ -560,7 +553,7 @@ Partial Public Class FormMain
 
 
                 End If
-                PrintLine(1, "" + str_comment) ' Write string to file.
+                PrintLine(1, str_comment) ' Write string to file.
 
                 FileClose(1)
                 Me.Text = "PercepMap+ V3 : Main Screen - " + FileName

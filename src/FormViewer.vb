@@ -34,7 +34,7 @@ Public Class FormViewer
 
     Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
         Try
-            Clipboard.SetDataObject(CType(PictureBox1.Image, Bitmap))
+            Clipboard.SetDataObject(PictureBox1.Image)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "PercepMap+ V3")
         End Try
