@@ -20,7 +20,7 @@ Partial Public Class FormMain
     ''' </summary>
     Friend Sub ViewPerceptionMapping()
         chkGraph = True
-        Dim GetSlashPosition, GetQuotationPosition, GetSinglePosition As String
+        Dim GetPipePosition, GetQuotationPosition, GetApostrophePosition As Integer
         Dim validData As Boolean
         Dim Num As String
         Try
@@ -96,9 +96,9 @@ Partial Public Class FormMain
                         lead = Row("option2")
                     End If
 
-                    GetSlashPosition = identifier.IndexOf("|")
+                    GetPipePosition = identifier.IndexOf("|")
                     GetQuotationPosition = identifier.IndexOf(Chr(34))
-                    GetSinglePosition = identifier.IndexOf("'")
+                    GetApostrophePosition = identifier.IndexOf("'")
 
                     ' A row may not lead to itself. For example, ID A with lead A is rejected,
                     ' while A leading to B passes.
@@ -106,7 +106,7 @@ Partial Public Class FormMain
                         MsgBox("Lead (" + identifier + ") cannot be same with identifier (" + lead + ").", MsgBoxStyle.Exclamation, "PercepMap+ V3")
                         validData = False
                     End If
-                    If GetSlashPosition >= 0 Then
+                    If GetPipePosition >= 0 Then
                         MsgBox("You cannot use | character for identifier", MsgBoxStyle.Exclamation, "PercepMap+ V3")
                         validData = False
                     End If
@@ -114,17 +114,17 @@ Partial Public Class FormMain
                         MsgBox("You cannot use "" character for identifier", MsgBoxStyle.Exclamation, "PercepMap+ V3")
                         validData = False
                     End If
-                    If GetSinglePosition >= 0 Then
+                    If GetApostrophePosition >= 0 Then
                         MsgBox("You cannot use  '  character for identifier", MsgBoxStyle.Exclamation, "PercepMap+ V3")
                         validData = False
                     End If
 
                     ' Descriptions may contain a single quote; only the pipe and the double quote
                     ' are refused here, unlike identifiers and leads.
-                    GetSlashPosition = perception.IndexOf("|")
+                    GetPipePosition = perception.IndexOf("|")
                     GetQuotationPosition = perception.IndexOf(Chr(34))
 
-                    If GetSlashPosition >= 0 Then
+                    If GetPipePosition >= 0 Then
                         MsgBox("You cannot use | character for perception", MsgBoxStyle.Exclamation, "PercepMap+ V3")
                         validData = False
                     End If
@@ -134,11 +134,11 @@ Partial Public Class FormMain
                     End If
 
 
-                    GetSlashPosition = lead.IndexOf("|")
+                    GetPipePosition = lead.IndexOf("|")
                     GetQuotationPosition = lead.IndexOf(Chr(34))
-                    GetSinglePosition = lead.IndexOf("'")
+                    GetApostrophePosition = lead.IndexOf("'")
 
-                    If GetSlashPosition >= 0 Then
+                    If GetPipePosition >= 0 Then
                         MsgBox("You cannot use | character for lead", MsgBoxStyle.Exclamation, "PercepMap+ V3")
                         validData = False
                     End If
@@ -146,7 +146,7 @@ Partial Public Class FormMain
                         MsgBox("You cannot use "" character for lead", MsgBoxStyle.Exclamation, "PercepMap+ V3")
                         validData = False
                     End If
-                    If GetSinglePosition >= 0 Then
+                    If GetApostrophePosition >= 0 Then
                         MsgBox("You cannot use  '  character for lead", MsgBoxStyle.Exclamation, "PercepMap+ V3")
                         validData = False
                     End If
@@ -284,8 +284,8 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub GetConflictArray()
 
-        Dim ConflictIdentifier As Integer
-        ConflictIdentifier = 0
+        Dim position As Integer
+        position = 0
         Dim ID As String
         ID = ""
 
@@ -305,23 +305,23 @@ Partial Public Class FormMain
             ' lead. The walk stops only when a lead is already in the chain, so for A→B, B→C, C→B
             ' the chain becomes A, B, C.
             While Not Loop_Check_Conflict
-                For ConflictIdentifier = 0 To DataSet1.Tables(0).Rows.Count - 1
-                    If ID = DataSet1.Tables(0).Rows(ConflictIdentifier).Item("ID") Then
+                For position = 0 To DataSet1.Tables(0).Rows.Count - 1
+                    If ID = DataSet1.Tables(0).Rows(position).Item("ID") Then
                         If RadioButton1.Checked = True Then
-                            ID = DataSet1.Tables(0).Rows(ConflictIdentifier).Item("Option1")
+                            ID = DataSet1.Tables(0).Rows(position).Item("Option1")
                         ElseIf RadioButton2.Checked = True Then
-                            ID = DataSet1.Tables(0).Rows(ConflictIdentifier).Item("Option2")
+                            ID = DataSet1.Tables(0).Rows(position).Item("Option2")
                         End If
                         If Not ListConflictArray1.Contains(ID) Then
                             ListConflictArray1.Add(ID)
 
                         Else
-                            GoTo block
+                            GoTo SecondChain
                         End If
                     End If
                 Next
             End While
-block:
+SecondChain:
             'get second conflict identifier got some lead
 
             ID = ConflictNodes(1)
@@ -330,23 +330,23 @@ block:
             ListConflictArray2.Add(ID)
 
             While Not Loop_Check_Conflict
-                For ConflictIdentifier = 0 To DataSet1.Tables(0).Rows.Count - 1
-                    If ID = DataSet1.Tables(0).Rows(ConflictIdentifier).Item("ID") Then
+                For position = 0 To DataSet1.Tables(0).Rows.Count - 1
+                    If ID = DataSet1.Tables(0).Rows(position).Item("ID") Then
                         If RadioButton1.Checked = True Then
-                            ID = DataSet1.Tables(0).Rows(ConflictIdentifier).Item("Option1")
+                            ID = DataSet1.Tables(0).Rows(position).Item("Option1")
                         ElseIf RadioButton2.Checked = True Then
-                            ID = DataSet1.Tables(0).Rows(ConflictIdentifier).Item("Option2")
+                            ID = DataSet1.Tables(0).Rows(position).Item("Option2")
                         End If
                         If Not ListConflictArray2.Contains(ID) Then
                             ListConflictArray2.Add(ID)
 
                         Else
-                            GoTo block1
+                            GoTo JoinChains
                         End If
                     End If
                 Next
             End While
-block1:
+JoinChains:
             'for array 1
 
             Dim out As Integer = 0
@@ -358,15 +358,15 @@ block1:
             ' identifier in the second chain. For example, with chains A, B, C, D and E, F, C, D,
             ' the meeting point is C at index 2, so ConflictArray1 gets A, B, C and out becomes 1.
             For Each StringStartArray1 In ListConflictArray1
-                ConflictIdentifier = 0
+                position = 0
                 For Each StringUnionArray2 In ListConflictArray2
                     If StringStartArray1 = StringUnionArray2 Then
                         ConflictArray1.Add(StringStartArray1)
-                        out = ConflictIdentifier - 1
+                        out = position - 1
                         isContain = False
                         Exit For
                     End If
-                    ConflictIdentifier = ConflictIdentifier + 1
+                    position = position + 1
                 Next
                 ' isContain is only cleared when a meeting point is found, and the loop then exits
                 ' at once, so it never needs resetting inside the loop.
@@ -381,8 +381,8 @@ block1:
             ' Appends the part of the second chain that leads up to the meeting point. Continuing
             ' the example, out = 1 adds E and F, giving A, B, C, E, F. If the second chain starts
             ' at the meeting point, out is -1 and nothing is added.
-            For ConflictIdentifier = 0 To out
-                ConflictArray1.Add(ListConflictArray2(ConflictIdentifier))
+            For position = 0 To out
+                ConflictArray1.Add(ListConflictArray2(position))
             Next
 
             'for array 2
@@ -391,16 +391,16 @@ block1:
             ' Same join seen from the second chain. In the example this gives E, F, C, then A and
             ' B from the first chain.
             For Each StringStartArray2 In ListConflictArray2
-                ConflictIdentifier = 0
+                position = 0
                 For Each StringUnionArray1 In ListConflictArray1
                     If StringStartArray2 = StringUnionArray1 Then
                         ConflictArray2.Add(StringStartArray2)
-                        out1 = ConflictIdentifier - 1
+                        out1 = position - 1
                         isContain = False
                         Exit For
 
                     End If
-                    ConflictIdentifier = ConflictIdentifier + 1
+                    position = position + 1
                 Next
                 If isContain Then
                     ConflictArray2.Add(StringStartArray2)
@@ -408,8 +408,8 @@ block1:
                     Exit For
                 End If
             Next
-            For ConflictIdentifier = 0 To out1
-                ConflictArray2.Add(ListConflictArray1(ConflictIdentifier))
+            For position = 0 To out1
+                ConflictArray2.Add(ListConflictArray1(position))
             Next
 
 

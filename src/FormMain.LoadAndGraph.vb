@@ -93,9 +93,9 @@ Partial Public Class FormMain
         Dim fileName                            'file path to the generated image
 
         Dim strNodes As String = ""             'to write Nodes
-        Dim strNodes1 As String = ""            'to write Lead
+        Dim strEdges As String = ""            'to write Lead
         Dim strLeads As String = ""
-        Dim strConflict As String = ""
+        Dim strColours As String = ""
 
         Dim shape As String
         Dim fontname As String
@@ -103,7 +103,7 @@ Partial Public Class FormMain
 
         Dim gr As String = ""
 
-        Dim perception1 As String = ""          'label line of each node
+        Dim nodeLabel As String = ""          'label line of each node
 
         ' Shape names are lowercased to match DOT's lowercase shape keywords. Font and size are
         ' placed into the node defaults as typed, the font in quotes, as a name may hold spaces.
@@ -113,9 +113,9 @@ Partial Public Class FormMain
 
         ''''''''''''''''''''''''' For Combine Complete Perception  ''''''''''''''''''''''''''''  
 
-        Dim testcombine As String = ""
+        Dim wrappedText As String = ""
         ' A single space, used both to split the perception into words and to join them back.
-        Dim width As String = " "
+        Dim space As String = " "
 
         ' also "Perception" column may have what kind of data (e.g. if a perception is spread on many line or there is no proper space between two words)
 
@@ -160,15 +160,15 @@ Partial Public Class FormMain
 
             If perception.Length < 8 Then
                 ' Text under 8 characters goes into the label as it is, without wrapping.
-                testcombine = perception
+                wrappedText = perception
 
             Else
                 ' Words are added back one at a time, each followed by a space. As soon as the
                 ' pending chunk passes 20 characters, it moves to newmaxstring followed by a
                 ' literal backslash-n, which DOT treats as a line break in labels.
-                perceptArr = perception.Split(width)
+                perceptArr = perception.Split(space)
                 For Each word In perceptArr
-                    newwordstring += word & width
+                    newwordstring += word & space
 
 
                     ' For "the quick brown fox jumps on", the chunk is 20 characters at "fox "
@@ -191,50 +191,50 @@ Partial Public Class FormMain
                     newmaxstring = newmaxstring.Substring(0, newmaxstring.Length - 2)   ' this one will remove the last "\n" from the entire string
                 End If
 
-                testcombine = newmaxstring & newwordstring
+                wrappedText = newmaxstring & newwordstring
 
             End If
 
             ''''''''''''''''''    Here ends the code for Complete Perception
 
             ' Define dynamic color
-            Dim newvalue As String = ""
-            Dim newstrValue As String
+            Dim colour As String = ""
+            Dim score As String
             ' Scores are read by position, so a table with more rows than scores runs past the end
             ' of the list.
-            newstrValue = CombineScoreArray(i)
+            score = CombineScoreArray(i)
 
             ' With thresholds 2, 4, 6, 8, 10, a score of 5 fails <=2 and <=4 and matches <=6, so
-            ' it becomes yellow. Only a score exactly equal to devider(4) becomes red.
-            If newstrValue <= devider(0) Then
-                newvalue = "skyblue"
-            ElseIf newstrValue <= devider(1) Then
-                newvalue = "green"
-            ElseIf newstrValue <= devider(2) Then
-                newvalue = "yellow"
-            ElseIf newstrValue <= devider(3) Then
-                newvalue = "orange"
-            ElseIf newstrValue = devider(4) Then
+            ' it becomes yellow. Only a score exactly equal to scoreLimits(4) becomes red.
+            If score <= scoreLimits(0) Then
+                colour = "skyblue"
+            ElseIf score <= scoreLimits(1) Then
+                colour = "green"
+            ElseIf score <= scoreLimits(2) Then
+                colour = "yellow"
+            ElseIf score <= scoreLimits(3) Then
+                colour = "orange"
+            ElseIf score = scoreLimits(4) Then
 
-                newvalue = "red"
+                colour = "red"
             End If
 
             ' The label reads "ID. wrapped text (score)", and the node colour is the one picked
             ' above. Node statements are joined with no separator, which DOT accepts.
-            perception1 = identifier & "[label = """ & identifier & ". " & testcombine & " (" & newstrValue & ") """ & ", color = " & newvalue & "]"
-            strNodes += perception1
+            nodeLabel = identifier & "[label = """ & identifier & ". " & wrappedText & " (" & score & ") """ & ", color = " & colour & "]"
+            strNodes += nodeLabel
 
             ' Each row gives exactly one edge, from its ID to the chosen lead.
             strLeads = identifier & "->" & lead & ";"
-            strNodes1 += strLeads
+            strEdges += strLeads
 
             ' Every node's colour is stated again as a separate statement, placed between the loop
             ' shapes and the conflict shapes in the final DOT text.
-            strConflict += identifier & "[color = " & newvalue & "] ;"
+            strColours += identifier & "[color = " & colour & "] ;"
 
             ' The wrapping buffers are built with +=, so they must be cleared. Otherwise the next
             ' row's label would start with this row's text.
-            testcombine = ""
+            wrappedText = ""
             newmaxstring = ""
             newwordstring = ""
             word = ""
@@ -273,7 +273,7 @@ Partial Public Class FormMain
         '''''' Setup the graph...
 
         gr = "digraph G {" & "node [shape = " & shape & ", fontname =""" & fontname & """, fontsize = " & fontsize & ", style = filled]; " _
-            & strNodes & strNodes1 & strLoopNodes & strConflict & strConflictNodes & "}"
+            & strNodes & strEdges & strLoopNodes & strColours & strConflictNodes & "}"
 
 
         Dim obj
@@ -325,7 +325,7 @@ Partial Public Class FormMain
 
     ''' <summary>
     ''' Follows the same steps as CreateGraph, except the word-wrapping step is left out.
-    ''' testcombine stays "" for every row, so each label shows only the ID and the score.
+    ''' wrappedText stays "" for every row, so each label shows only the ID and the score.
     ''' </summary>
     Private Sub CreateGraphWithoutDesc(ByVal graphtype As String)
 
@@ -333,9 +333,9 @@ Partial Public Class FormMain
         Dim fileName                            'file path to the generated image
 
         Dim strNodes As String = ""             'to write Nodes
-        Dim strNodes1 As String = ""            'to write Lead
+        Dim strEdges As String = ""            'to write Lead
         Dim strLeads As String = ""
-        Dim strConflict As String = ""
+        Dim strColours As String = ""
 
         Dim shape As String
         Dim fontname As String
@@ -343,7 +343,7 @@ Partial Public Class FormMain
 
         Dim gr As String = ""
 
-        Dim perception1 As String = ""          'label line of each node
+        Dim nodeLabel As String = ""          'label line of each node
 
         shape = cmbShape.Text.ToLower
         fontname = cmbFont.Text
@@ -351,10 +351,10 @@ Partial Public Class FormMain
 
         ''''''''''''''''''''''''' For Combine Complete Perception  ''''''''''''''''''''''''''''  
 
-        Dim testcombine As String = ""
+        Dim wrappedText As String = ""
         ' These wrapping variables are declared and reset each row but never filled in this
         ' method.
-        Dim width As String = " "
+        Dim space As String = " "
         Dim perceptArr() As String
         Dim word As String = ""
         Dim newwordstring As String = ""
@@ -392,36 +392,36 @@ Partial Public Class FormMain
 
 
             ' Define dynamic color
-            Dim newvalue As String = ""
-            Dim newstrValue As String
+            Dim colour As String = ""
+            Dim score As String
             ' Uses the same positional score lookup and the same five-threshold colour cascade as
             ' CreateGraph.
-            newstrValue = CombineScoreArray(i)
+            score = CombineScoreArray(i)
 
-            If newstrValue <= devider(0) Then
-                newvalue = "skyblue"
-            ElseIf newstrValue <= devider(1) Then
-                newvalue = "green"
-            ElseIf newstrValue <= devider(2) Then
-                newvalue = "yellow"
-            ElseIf newstrValue <= devider(3) Then
-                newvalue = "orange"
-            ElseIf newstrValue = devider(4) Then
+            If score <= scoreLimits(0) Then
+                colour = "skyblue"
+            ElseIf score <= scoreLimits(1) Then
+                colour = "green"
+            ElseIf score <= scoreLimits(2) Then
+                colour = "yellow"
+            ElseIf score <= scoreLimits(3) Then
+                colour = "orange"
+            ElseIf score = scoreLimits(4) Then
 
-                newvalue = "red"
+                colour = "red"
             End If
 
-            ' Because testcombine is empty, a node with ID 3 and score 5 gets the label "3.  (5)
+            ' Because wrappedText is empty, a node with ID 3 and score 5 gets the label "3.  (5)
             ' ".
-            perception1 = identifier & "[label = """ & identifier & ". " & testcombine & " (" & newstrValue & ") """ & ", color = " & newvalue & "]"
-            strNodes += perception1
+            nodeLabel = identifier & "[label = """ & identifier & ". " & wrappedText & " (" & score & ") """ & ", color = " & colour & "]"
+            strNodes += nodeLabel
 
             strLeads = identifier & "->" & lead & ";"
-            strNodes1 += strLeads
+            strEdges += strLeads
 
-            strConflict += identifier & "[color = " & newvalue & "] ;"
+            strColours += identifier & "[color = " & colour & "] ;"
 
-            testcombine = ""
+            wrappedText = ""
             newmaxstring = ""
             newwordstring = ""
             word = ""
@@ -461,7 +461,7 @@ Partial Public Class FormMain
         '''''' Setup the graph...
 
         gr = "digraph G {" & "node [shape = " & shape & ", fontname =""" & fontname & """, fontsize = " & fontsize & ", style = filled]; " _
-            & strNodes & strNodes1 & strLoopNodes & strConflict & strConflictNodes & "}"
+            & strNodes & strEdges & strLoopNodes & strColours & strConflictNodes & "}"
 
 
         Dim obj

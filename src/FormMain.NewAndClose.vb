@@ -18,13 +18,13 @@ Partial Public Class FormMain
     ''' between the first and second "=" becomes the product code; "/u" with no "=" is no switch.
     ''' </summary>
     Public Sub New()
-        Dim No As String
+        Dim arg As String
         ' The first element is the executable's own path, so in practice only the arguments after
         ' it can match "/u".
-        Dim Arr() As String = System.Environment.GetCommandLineArgs
-        For Each No In Arr
-            If No.Split("="c)(0).ToLower = "/u" And No.Contains("=") Then
-                Dim ProductID As String = No.Split("="c)(1)
+        Dim args() As String = System.Environment.GetCommandLineArgs
+        For Each arg In args
+            If arg.Split("="c)(0).ToLower = "/u" And arg.Contains("=") Then
+                Dim ProductID As String = arg.Split("="c)(1)
                 ' SpecialFolder.System resolves to the Windows system directory, where msiexec.exe
                 ' is expected to be found.
                 Dim windir As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.System)

@@ -16,8 +16,8 @@ Partial Public Class FormMain
         Dim temp_str As String
         Dim result_str As String
         Dim firstmember As String
-        Dim A As System.Collections.ArrayList
-        Dim divider As Decimal
+        Dim listedLoopNodes As System.Collections.ArrayList
+        Dim quarter As Decimal
 
 
         'Clear Value
@@ -99,12 +99,12 @@ Partial Public Class FormMain
                 ' Second pass: from each row j, leads are followed one hop at a time. The visited
                 ' list ElementScoreArray is seeded with j's own target.
                 If RadioButton1.Checked = True Then
-                    Me.temp_str = CStr(DataSet1.Tables(0).Rows(j).Item("Option1"))
-                    ElementScoreArray.Add(Me.temp_str)
+                    Me.walk_str = CStr(DataSet1.Tables(0).Rows(j).Item("Option1"))
+                    ElementScoreArray.Add(Me.walk_str)
 
                 ElseIf RadioButton2.Checked = True Then
-                    Me.temp_str = CStr(DataSet1.Tables(0).Rows(j).Item("Option2"))
-                    ElementScoreArray.Add(Me.temp_str)
+                    Me.walk_str = CStr(DataSet1.Tables(0).Rows(j).Item("Option2"))
+                    ElementScoreArray.Add(Me.walk_str)
 
                 End If
 
@@ -115,7 +115,7 @@ Partial Public Class FormMain
                 Do While Loop_Check = False
                     For k = 0 To DataSet1.Tables(0).Rows.Count - 1
                         ' Finds the row whose ID is the current position in the walk.
-                        If Me.temp_str = DataSet1.Tables(0).Rows(k).Item("ID") Then
+                        If Me.walk_str = DataSet1.Tables(0).Rows(k).Item("ID") Then
 
                             If RadioButton1.Checked = True Then
                                 ' The current row leads straight back to row j, so j lies on a
@@ -123,15 +123,15 @@ Partial Public Class FormMain
                                 ' is j's predecessor on the loop, is recorded once in LoopNodes.
                                 If DataSet1.Tables(0).Rows(j).Item("ID") = DataSet1.Tables(0).Rows(k).Item("Option1") Then
                                     LoopScoreArray.Add(4)
-                                    If LoopNodes.Contains(Me.temp_str) = False Then
-                                        LoopNodes.Add(Me.temp_str)
+                                    If LoopNodes.Contains(Me.walk_str) = False Then
+                                        LoopNodes.Add(Me.walk_str)
                                     End If
                                     ElementScoreArray.Clear()
                                     Exit Do
 
                                 ElseIf ElementScoreArray.Contains(DataSet1.Tables(0).Rows(k).Item("Option1")) = False Then
                                     ElementScoreArray.Add(DataSet1.Tables(0).Rows(k).Item("Option1"))
-                                    Me.temp_str = CStr(DataSet1.Tables(0).Rows(k).Item("Option1"))
+                                    Me.walk_str = CStr(DataSet1.Tables(0).Rows(k).Item("Option1"))
 
                                 Else
                                     LoopScoreArray.Add(0)
@@ -143,8 +143,8 @@ Partial Public Class FormMain
 
                                 If DataSet1.Tables(0).Rows(j).Item("ID") = DataSet1.Tables(0).Rows(k).Item("Option2") Then
                                     LoopScoreArray.Add(4)
-                                    If LoopNodes.Contains(Me.temp_str) = False Then
-                                        LoopNodes.Add(Me.temp_str)
+                                    If LoopNodes.Contains(Me.walk_str) = False Then
+                                        LoopNodes.Add(Me.walk_str)
                                     End If
                                     ElementScoreArray.Clear()
                                     Exit Do
@@ -152,7 +152,7 @@ Partial Public Class FormMain
                                 ElseIf ElementScoreArray.Contains(DataSet1.Tables(0).Rows(k).Item("Option2")) = False Then
 
                                     ElementScoreArray.Add(DataSet1.Tables(0).Rows(k).Item("Option2"))
-                                    Me.temp_str = CStr(DataSet1.Tables(0).Rows(k).Item("Option2"))
+                                    Me.walk_str = CStr(DataSet1.Tables(0).Rows(k).Item("Option2"))
                                 Else
 
                                     LoopScoreArray.Add(0)
@@ -186,16 +186,16 @@ Partial Public Class FormMain
 
             temp_str = ""
             result_str = ""
-            ' A holds every ID already printed as part of a loop. A loop with several members in
-            ' LoopNodes is therefore listed only once.
-            A = New System.Collections.ArrayList
+            ' listedLoopNodes holds every ID already printed as part of a loop. A loop with several
+            ' members in LoopNodes is therefore listed only once.
+            listedLoopNodes = New System.Collections.ArrayList
             ' Example: the loop 1→2→3→1 puts 3, 1 and 2 in LoopNodes. Starting at 3, the walk adds
             ' 1 and then 2, and stops when the next target is 3 again, giving "3,1,2". After that,
-            ' 1 and 2 are skipped because they are already in A.
+            ' 1 and 2 are skipped because they are already in listedLoopNodes.
             For i = 0 To LoopNodes.Count - 1
                 temp_str = CStr(LoopNodes(i))
-                If A.Contains(temp_str) = False Then
-                    A.Add(temp_str)
+                If listedLoopNodes.Contains(temp_str) = False Then
+                    listedLoopNodes.Add(temp_str)
                     result_str = temp_str
                     Do While Loop_Check = False
                         For j = 0 To DataSet1.Tables(0).Rows.Count - 1
@@ -210,7 +210,7 @@ Partial Public Class FormMain
                                 If temp_str = LoopNodes(i) Then
                                     Exit Do
                                 End If
-                                A.Add(temp_str)
+                                listedLoopNodes.Add(temp_str)
                                 result_str = result_str + "," + temp_str
                             End If
                         Next
@@ -270,15 +270,15 @@ Partial Public Class FormMain
             Next
             ' Builds band limits from the highest score: one quarter, one half and three quarters
             ' of it, then one below the top and the top itself. For example, a top score of 8
-            ' gives 2, 4, 6, 7 and 8. divider is Decimal, so a top of 6 gives quarters of 1.5, 3
-            ' and 4.5. With no rows at all, every limit is 0 except devider(3), which is -1.
-            divider = i / 4
-            ReDim Preserve devider(4)
-            devider(0) = 0 + (divider)
-            devider(1) = 0 + (2 * (divider))
-            devider(2) = 0 + (3 * (divider))
-            devider(3) = value_array(m) - 1
-            devider(4) = value_array(m)
+            ' gives 2, 4, 6, 7 and 8. quarter is Decimal, so a top of 6 gives quarters of 1.5, 3
+            ' and 4.5. With no rows at all, every limit is 0 except scoreLimits(3), which is -1.
+            quarter = i / 4
+            ReDim Preserve scoreLimits(4)
+            scoreLimits(0) = 0 + (quarter)
+            scoreLimits(1) = 0 + (2 * (quarter))
+            scoreLimits(2) = 0 + (3 * (quarter))
+            scoreLimits(3) = value_array(m) - 1
+            scoreLimits(4) = value_array(m)
             ' Summary counts: the loops shown in ListBox2, the entries of ListBox3, and the
             ' collector IDs found above.
             txtLoop.Text = ListBox2.Items.Count.ToString
@@ -370,17 +370,17 @@ Partial Public Class FormMain
     Private Sub OpenFile()
         Dim percep_str As String = ""
         Dim option1_selected_str As String = ""
-        Dim c As String = ""
+        Dim id_str As String = ""
         Dim option2_selected_str As String = ""
-        Dim chk As Boolean
+        Dim isOldFormat As Boolean
         Dim strArr() As String
         Dim OpenFileDialog1 As New OpenFileDialog
 
         Dim ArrLine As String
-        Dim DBCount As Integer
+        Dim number As Integer
         Dim strLine As String
         Dim r As StreamReader
-        Dim A As System.Collections.ArrayList
+        Dim lines As System.Collections.ArrayList
         Dim conflict_str As String
 
         OpenFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath
@@ -391,10 +391,10 @@ Partial Public Class FormMain
         FileName = ""
 
         Try
-            A = New System.Collections.ArrayList
-            A.Clear()
-            chk = False
-            Dim txtcommentCount As Integer = 0
+            lines = New System.Collections.ArrayList
+            lines.Clear()
+            isOldFormat = False
+            Dim lineCount As Integer = 0
             Dim txttitleCount As Integer = 0
             Dim i As Integer = 0
             If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -410,46 +410,46 @@ Partial Public Class FormMain
                     ' is only known once the whole file has been read.
                     strLine = r.ReadLine()
                     'Add array list
-                    A.Add(strLine)
-                    txtcommentCount = txtcommentCount + 1
+                    lines.Add(strLine)
+                    lineCount = lineCount + 1
                 Loop
                 r.close()
 
                 ' A one-line file makes the title and the comment the same line and adds no rows.
-                ' An empty file makes A(0) throw, and the Catch reports it.
-                txttitle.Text = A(0)
-                txtComment.Text = A(txtcommentCount - 1)
+                ' An empty file makes lines(0) throw, and the Catch reports it.
+                txttitle.Text = lines(0)
+                txtComment.Text = lines(lineCount - 1)
 
                 'Split line array
-                For i = 1 To A.Count - 2
-                    ArrLine = A(i)
+                For i = 1 To lines.Count - 2
+                    ArrLine = lines(i)
                     ' Every data line must split into at least five fields. With fewer, strArr(3)
                     ' or strArr(4) throws.
                     strArr = ArrLine.Split("|")
                     ' The first field is compared with the number 0, so it is converted to a
-                    ' number and a non-numeric ID throws. Once a zero ID is seen, chk stays true
-                    ' for every later line of the file.
+                    ' number and a non-numeric ID throws. Once a zero ID is seen, isOldFormat stays
+                    ' true for every later line of the file.
                     If strArr(0) = 0 Then
                         MsgBox("This Perception Mapping saved file is created in the previous version of Perception Mapping.The data may not compatible with the new version. Please check back all your Perception ID and Lead To in this saved file before saving in new format.")
-                        chk = True
+                        isOldFormat = True
                     End If
                     ' In conversion mode the ID becomes the line's position, with the first data
                     ' line as 1, and each non-empty lead is raised by one. For example, the first
                     ' line "0|A|2||" becomes ID 1 leading to 3, which matches the old ID 2 on the
                     ' third line being renumbered to 3.
-                    If chk = True Then
-                        c = i.ToString
+                    If isOldFormat = True Then
+                        id_str = i.ToString
                         percep_str = strArr(1)
-                        DBCount = Convert.ToInt32(strArr(2)) + 1
-                        option1_selected_str = DBCount.ToString
+                        number = Convert.ToInt32(strArr(2)) + 1
+                        option1_selected_str = number.ToString
                         If strArr(3) = "" Then
                             option2_selected_str = ""
                         Else
-                            DBCount = Convert.ToInt32(strArr(3)) + 1
-                            option2_selected_str = DBCount.ToString
+                            number = Convert.ToInt32(strArr(3)) + 1
+                            option2_selected_str = number.ToString
                         End If
                     Else
-                        c = strArr(0)
+                        id_str = strArr(0)
                         percep_str = strArr(1)
                         option1_selected_str = strArr(2)
 
@@ -473,7 +473,7 @@ Partial Public Class FormMain
                     ' instantiate the record 
                     DataRow = DataTable.NewRow()
                     ' set the values 
-                    DataRow.Item("ID") = c
+                    DataRow.Item("ID") = id_str
                     DataRow.Item("Percep") = percep_str
                     DataRow.Item("Option1") = option1_selected_str
                     DataRow.Item("Option2") = option2_selected_str
@@ -488,7 +488,7 @@ Partial Public Class FormMain
 
             End If
 
-            chk = False
+            isOldFormat = False
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "PercepMap+ V3")
@@ -502,7 +502,7 @@ Partial Public Class FormMain
     ''' then the comment line. Save and Save As both call this, so the dialog appears every time.
     ''' </summary>
     Private Sub SaveFile()
-        Dim str_id, str_percep, str_option1_selected, str_option2_selected, str_conflict, str_comment, str_u As String
+        Dim str_id, str_percep, str_option1_selected, str_option2_selected, str_conflict, str_comment, str_title As String
 
 
         Dim SaveFileDialog1 As New SaveFileDialog
@@ -516,7 +516,7 @@ Partial Public Class FormMain
         ' FileName is cleared before the dialog, so the dialog opens with no preset name and
         ' FileName stays empty if the user cancels.
         FileName = ""
-        str_u = txttitle.Text
+        str_title = txttitle.Text
         str_comment = txtComment.Text
         ' An empty comment is replaced with a placeholder, so the last line, which OpenFile reads
         ' back as the comment, is never blank.
@@ -537,7 +537,7 @@ Partial Public Class FormMain
                 'Open File for write
                 FileOpen(1, FileName, OpenMode.Output)
 
-                PrintLine(1, str_u) ' Write string to file.
+                PrintLine(1, str_title) ' Write string to file.
                 If DataSet1.Tables(0).Rows.Count <> 0 Then
 
                     ' Write string to file.
@@ -577,8 +577,8 @@ Partial Public Class FormMain
         ' pending messages run, so they run first and the shot does not keep the menu.
         Application.DoEvents()
         hImage = GetRegionImage(rc)
-        Dim f2 As New FormViewer
-        f2.ShowDialog()
+        Dim viewer As New FormViewer
+        viewer.ShowDialog()
 
     End Sub
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click

@@ -306,13 +306,13 @@ Partial Public Class FormMain
     ''' Declared with no bounds, so the array is Nothing until ReDim gives it a size; indexing it
     ''' before then throws NullReferenceException.
     ''' </summary>
-    Private devider() As Decimal
+    Private scoreLimits() As Decimal
     Private i As Integer
     Private j As Integer
     Private k As Integer
     Private m As Integer
 
-    Private temp_str As String
+    Private walk_str As String
     Private temp_str_3 As String
 
 

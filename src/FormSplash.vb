@@ -5,8 +5,8 @@ Public Class FormSplash
     ''' ticks. It is not reset when another instance loads.
     ''' </summary>
     Public Shared opacityRate As Double = 0
-    Public Shared maximizeRate As Boolean = True
-    Public Shared minimizeRate As Boolean = False
+    Public Shared fadingIn As Boolean = True
+    Public Shared fadingOut As Boolean = False
     Public Shared killApplication As Boolean = False
 
     Private Sub FormSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -28,24 +28,24 @@ Public Class FormSplash
                 Me.Opacity = opacityRate
             End If
 
-        ElseIf maximizeRate = True Then
+        ElseIf fadingIn = True Then
             opacityRate = opacityRate + 0.025
             Me.Opacity = opacityRate
             ' Switching to fade-out still leaves opacityRate at or above 1, so the hold phase runs
             ' first.
             If opacityRate >= 1 Then
-                maximizeRate = False
-                minimizeRate = True
+                fadingIn = False
+                fadingOut = True
             End If
-        ElseIf minimizeRate = True Then
+        ElseIf fadingOut = True Then
             opacityRate = opacityRate - 0.025
             If opacityRate < 0 Then
                 opacityRate = 0.0
             End If
             Me.Opacity = opacityRate
             If Me.Opacity <= 0 Then
-                minimizeRate = False
-                maximizeRate = False
+                fadingOut = False
+                fadingIn = False
             End If
         Else
             ' Reached only after fade-out clears both flags.
