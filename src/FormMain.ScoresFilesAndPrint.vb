@@ -274,9 +274,9 @@ Partial Public Class FormMain
             ' and 4.5. With no rows at all, every limit is 0 except scoreLimits(3), which is -1.
             quarter = i / 4
             ReDim Preserve scoreLimits(4)
-            scoreLimits(0) = 0 + (quarter)
-            scoreLimits(1) = 0 + (2 * (quarter))
-            scoreLimits(2) = 0 + (3 * (quarter))
+            scoreLimits(0) = quarter
+            scoreLimits(1) = 2 * quarter
+            scoreLimits(2) = 3 * quarter
             scoreLimits(3) = value_array(m) - 1
             scoreLimits(4) = value_array(m)
             ' Summary counts: the loops shown in ListBox2, the entries of ListBox3, and the
