@@ -1,4 +1,3 @@
-Imports System.Resources
 Imports System.Globalization
 Imports System.Threading
 Imports System.ComponentModel
