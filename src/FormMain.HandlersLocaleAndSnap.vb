@@ -244,6 +244,16 @@ Partial Public Class FormMain
         DataGridView1.AllowUserToAddRows = True
     End Sub
 
+    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
+        ' Under Mono the new-row line is hidden while Delete removes rows, or the cell would move onto it
+        ' after the last row and DataGridView1_CellEnter would take that for an entry. KeyUp shows it again.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso e.KeyCode = Keys.Delete Then DataGridView1.AllowUserToAddRows = False
+    End Sub
+
+    Private Sub DataGridView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyUp
+        If e.KeyCode = Keys.Delete Then DataGridView1.AllowUserToAddRows = True
+    End Sub
+
     Private Sub DataGridView1_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved
         ' Mono's Delete key raises no UserDeletedRow, so there the rows below are renumbered here
         ' (not while the whole table is cleared).

@@ -2,7 +2,8 @@ Imports System.Reflection
 Imports PercepMapPlus
 
 ''' <summary>
-''' The Input grid: perceptions typed into the new row are numbered, and deleting a row renumbers.
+''' The Input grid: perceptions typed into the new row are numbered, and deleting a row renumbers
+''' and keeps the new-row line.
 ''' </summary>
 <TestFixture>
 Public Class InputGridTests
@@ -35,6 +36,18 @@ Public Class InputGridTests
                      GetType(DataGridView).GetMethod("ProcessDeleteKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {Keys.Delete})
                  End Sub)
             Assert.That(OnUi(rows), [Is].EqualTo({"1 Low price", "2 Fresh"}))
+
+            ' Delete pressed on the last row leaves no row in its place and the new-row line below the rest.
+            OnUi(Sub()
+                     grid.ClearSelection()
+                     grid.CurrentCell = grid.Rows(1).Cells(0)
+                     grid.Rows(1).Selected = True
+                     For Each handler As String In {"OnKeyDown", "OnKeyUp"}
+                         GetType(DataGridView).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New KeyEventArgs(Keys.Delete)})
+                     Next
+                 End Sub)
+            Assert.That(OnUi(rows), [Is].EqualTo({"1 Low price"}))
+            Assert.That(OnUi(Function() grid.RowCount = 2 AndAlso grid.Rows(1).IsNewRow), [Is].True)
 
             ' A perception typed below the rows of an opened file is added after them.
             Dim file As String = Path.Combine(Path.GetTempPath(), "InputGridTests.pmt")
