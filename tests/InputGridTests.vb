@@ -29,23 +29,11 @@ Public Class InputGridTests
             Assert.That(OnUi(rows), [Is].EqualTo({"1 Good taste", "2 Low price", "3 Fresh"}))
 
             ' Select the first row by its header and press Delete.
-            OnUi(Sub()
-                     grid.ClearSelection()
-                     grid.CurrentCell = grid.Rows(0).Cells(0)
-                     grid.Rows(0).Selected = True
-                     GetType(DataGridView).GetMethod("ProcessDeleteKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {Keys.Delete})
-                 End Sub)
+            OnUi(Sub() DeleteRow(grid, 0))
             Assert.That(OnUi(rows), [Is].EqualTo({"1 Low price", "2 Fresh"}))
 
-            ' Delete pressed on the last row leaves no row in its place and the new-row line below the rest.
-            OnUi(Sub()
-                     grid.ClearSelection()
-                     grid.CurrentCell = grid.Rows(1).Cells(0)
-                     grid.Rows(1).Selected = True
-                     For Each handler As String In {"OnKeyDown", "OnKeyUp"}
-                         GetType(DataGridView).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New KeyEventArgs(Keys.Delete)})
-                     Next
-                 End Sub)
+            ' Delete on the last row leaves no row in its place and the new-row line below the rest.
+            OnUi(Sub() DeleteRow(grid, 1))
             Assert.That(OnUi(rows), [Is].EqualTo({"1 Low price"}))
             Assert.That(OnUi(Function() grid.RowCount = 2 AndAlso grid.Rows(1).IsNewRow), [Is].True)
 
@@ -70,6 +58,16 @@ Public Class InputGridTests
                      main.btnNew.PerformClick()
                  End Sub)
         End Try
+    End Sub
+
+    ''' <summary>Selects a row by its header and presses Delete, down and up, as the key arrives.</summary>
+    Private Shared Sub DeleteRow(ByVal grid As DataGridView, ByVal index As Integer)
+        grid.ClearSelection()
+        grid.CurrentCell = grid.Rows(index).Cells(0)
+        grid.Rows(index).Selected = True
+        For Each handler As String In {"OnKeyDown", "OnKeyUp"}
+            GetType(DataGridView).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New KeyEventArgs(Keys.Delete)})
+        Next
     End Sub
 
 End Class
